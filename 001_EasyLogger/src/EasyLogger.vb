@@ -495,7 +495,7 @@ ErrorHandler:
 
    End Sub
 
-   Private Sub RefreshMyTriggerL_Changed()
+   Private Sub RefreshMyTriggerL_Changed() Handles RefreshMyTriggerL.Changed
       ' Event will be reached every time the watched beWiSE variable changes or gets it value refreshed
 
       If RefreshMyTriggerL.FindFirst Then       'if it becomes empty or if the beWISE variable is doing something. if it doesn't then leave it
