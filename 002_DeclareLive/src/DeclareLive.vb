@@ -373,7 +373,7 @@ Public Class DeclareLive
     ''' Keeps the field limits in step with the type, whether the user picks it or
     ''' cbVariable_TextChanged sets it.
     ''' </summary>
-    Private Sub cbType_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles cbType.TextChanged
+    Private Sub cbType_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles cbType.TextChanged, cbType.SelectedIndexChanged
         TypeSpecific(cbType.Text)
     End Sub
 
@@ -614,7 +614,7 @@ L0:
     ''' the set box so a value typed for the earlier variable is not written to the new one. With no
     ''' match, both labels show ".".
     ''' </summary>
-    Private Sub cb_V1_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles cb_V1.TextChanged
+    Private Sub cb_V1_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles cb_V1.TextChanged, cb_V1.SelectedIndexChanged
 
         T_cb1.Filter = cb_V1.Text
         If T_cb1.FindFirst() Then
@@ -641,7 +641,7 @@ L0:
     ''' <summary>
     ''' Row 2 counterpart of cb_V1_TextChanged; the same filter, labels and clearing apply.
     ''' </summary>
-    Private Sub cb_V2_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles cb_V2.TextChanged
+    Private Sub cb_V2_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles cb_V2.TextChanged, cb_V2.SelectedIndexChanged
 
         T_cb2.Filter = cb_V2.Text
         If T_cb2.FindFirst() Then
@@ -664,7 +664,7 @@ L0:
         End If
     End Sub
 
-    Private Sub cb_V3_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles cb_V3.TextChanged
+    Private Sub cb_V3_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles cb_V3.TextChanged, cb_V3.SelectedIndexChanged
 
         T_cb3.Filter = cb_V3.Text
         If T_cb3.FindFirst() Then
@@ -685,7 +685,7 @@ L0:
         End If
     End Sub
 
-    Private Sub cb_V4_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles cb_V4.TextChanged
+    Private Sub cb_V4_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles cb_V4.TextChanged, cb_V4.SelectedIndexChanged
 
         T_cb4.Filter = cb_V4.Text
         If T_cb4.FindFirst() Then
@@ -706,7 +706,7 @@ L0:
         End If
     End Sub
 
-    Private Sub cb_V5_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles cb_V5.TextChanged
+    Private Sub cb_V5_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles cb_V5.TextChanged, cb_V5.SelectedIndexChanged
 
         T_cb5.Filter = cb_V5.Text
         If T_cb5.FindFirst() Then
@@ -727,7 +727,7 @@ L0:
         End If
     End Sub
 
-    Private Sub cb_V6_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles cb_V6.TextChanged
+    Private Sub cb_V6_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles cb_V6.TextChanged, cb_V6.SelectedIndexChanged
 
         T_cb6.Filter = cb_V6.Text
         If T_cb6.FindFirst() Then
@@ -748,7 +748,7 @@ L0:
         End If
     End Sub
 
-    Private Sub cb_V7_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles cb_V7.TextChanged
+    Private Sub cb_V7_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles cb_V7.TextChanged, cb_V7.SelectedIndexChanged
 
         T_cb7.Filter = cb_V7.Text
         If T_cb7.FindFirst() Then
@@ -770,7 +770,7 @@ L0:
         End If
     End Sub
 
-    Private Sub cb_V8_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles cb_V8.TextChanged
+    Private Sub cb_V8_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles cb_V8.TextChanged, cb_V8.SelectedIndexChanged
 
         T_cb8.Filter = cb_V8.Text
         If T_cb8.FindFirst() Then
@@ -791,7 +791,7 @@ L0:
         End If
     End Sub
 
-    Private Sub cb_V9_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles cb_V9.TextChanged
+    Private Sub cb_V9_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles cb_V9.TextChanged, cb_V9.SelectedIndexChanged
 
         T_cb9.Filter = cb_V9.Text
         If T_cb9.FindFirst() Then
@@ -819,7 +819,7 @@ L0:
     ''' Row 10 selection; the set box is cleared here too, so btSet_Click skips this row until a new
     ''' value is typed.
     ''' </summary>
-    Private Sub cb_V10_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles cb_V10.TextChanged
+    Private Sub cb_V10_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles cb_V10.TextChanged, cb_V10.SelectedIndexChanged
 
         T_cb10.Filter = cb_V10.Text
         If T_cb10.FindFirst() Then
