@@ -56,9 +56,9 @@ Public Class obj_LIST
     Private Sub Watch(ByVal state As Object)
         If Not Monitor.TryEnter(Me) Then Return
         Try
-            Dim now As String = Seen(Store.Load(StoreFile))
-            If now = LastSeen Then Return
-            LastSeen = now
+            Dim latest As String = Seen(Store.Load(StoreFile))
+            If latest = LastSeen Then Return
+            LastSeen = latest
             If Context Is Nothing Then
                 RaiseEvent Changed()
             Else
@@ -88,6 +88,11 @@ Public Class obj_LIST
         Return Store.Load(StoreFile).Variables.Find(Function(v) v.Handle = CursorHandle)
     End Function
 
+    Private Function Read(Of T)(ByVal field As Func(Of Variable, T)) As T
+        Dim v As Variable = Current()
+        Return If(v Is Nothing, Nothing, field(v))
+    End Function
+
     Public Function FindFirst() As Boolean
         Return MoveTo(Matching().FirstOrDefault())
     End Function
@@ -115,15 +120,13 @@ Public Class obj_LIST
 
     Public ReadOnly Property varName As String
         Get
-            Dim v As Variable = Current()
-            Return If(v Is Nothing, "", v.Name)
+            Return Read(Function(v) v.Name)
         End Get
     End Property
 
     Public ReadOnly Property varType As beWISE_Constants.enum_TYPES
         Get
-            Dim v As Variable = Current()
-            Return If(v Is Nothing, beWISE_Constants.enum_TYPES.PIW_STRING_VAR, v.Type)
+            Return Read(Function(v) v.Type)
         End Get
     End Property
 
@@ -158,36 +161,31 @@ Public Class obj_LIST
 
     Public ReadOnly Property varDescription As String
         Get
-            Dim v As Variable = Current()
-            Return If(v Is Nothing, "", v.Description)
+            Return Read(Function(v) v.Description)
         End Get
     End Property
 
     Public ReadOnly Property varRefreshRate As Integer
         Get
-            Dim v As Variable = Current()
-            Return If(v Is Nothing, 0, v.RefreshRate)
+            Return Read(Function(v) v.RefreshRate)
         End Get
     End Property
 
     Public ReadOnly Property varResolution As Integer
         Get
-            Dim v As Variable = Current()
-            Return If(v Is Nothing, 0, v.Resolution)
+            Return Read(Function(v) v.Resolution)
         End Get
     End Property
 
     Public ReadOnly Property varMinValue As Double
         Get
-            Dim v As Variable = Current()
-            Return If(v Is Nothing, 0, v.MinValue)
+            Return Read(Function(v) v.MinValue)
         End Get
     End Property
 
     Public ReadOnly Property varMaxValue As Double
         Get
-            Dim v As Variable = Current()
-            Return If(v Is Nothing, 0, v.MaxValue)
+            Return Read(Function(v) v.MaxValue)
         End Get
     End Property
 
