@@ -53,7 +53,7 @@ Public Class DeclareLiveTests
             Assert.Equal("a"c, key.KeyChar)
             f.cb_S(1).Text = "7"
             f.cb_S(2).Text = "new"
-            Part(Of Button)(f, "btSet").PerformClick()
+            Click(f, "btSet")
             Assert.Equal(7, Variable("Count").varValue)
             Assert.Equal("new", Variable("Name").varValue)
             Assert.True(WaitFor(Function() f.cb_val(1).Text = "7"))
@@ -70,7 +70,7 @@ Public Class DeclareLiveTests
                 f.cb_V(i + 1).Text = rows(i)
                 f.cb_S(i + 1).Text = texts(i)
             Next
-            Part(Of Button)(f, "btSet").PerformClick()
+            Click(f, "btSet")
             Dim errors = Enumerable.Range(1, 6).Select(Function(i) Err(f, "ErrorProvider1", "cb_S" & i)).ToArray()
             Assert.Equal({"", "Not the same type as the beWISE variable {DOUBLE}", "Not the same type as the beWISE variable {INTEGER}",
                           "Not the same type as the beWISE variable {STRING}", "Not the same type as the beWISE variable {UNKNOWN}",
@@ -100,7 +100,7 @@ Public Class DeclareLiveTests
         Using f As DeclareLive.DeclareLive = Show(Of DeclareLive.DeclareLive)()
             For Each created In {({"Level", "INTEGER", "12"}), ({"Speed", "DOUBLE", "2.5"}), ({"Mode", "STRING", "auto"})}
                 Fill(f, "cbVariable", created(0), "cbType", created(1), "txSet", created(2), "txDesc", "d", "txRef", "10", "txRes", "1", "txMax", "100")
-                Part(Of Button)(f, "btCreate").PerformClick()
+                Click(f, "btCreate")
                 Assert.Equal("", Err(f, "ErrorProvider2", "cbVariable"))
                 Assert.Equal("btUpd btDelete", Enabled(f))
                 Dim v As beWISE.obj_LIST = Variable(created(0))
@@ -116,20 +116,20 @@ Public Class DeclareLiveTests
         UseStore("Temp DOUBLE 21.5")
         Using f As DeclareLive.DeclareLive = Show(Of DeclareLive.DeclareLive)()
             Fill(f, "cbVariable", "Level", "cbType", "INTEGER", "txMin", "5", "txMax", "1")
-            Part(Of Button)(f, "btCreate").PerformClick()
+            Click(f, "btCreate")
             Assert.Equal("Minimum must be less or equal than maximum.", Err(f, "ErrorProvider2", "txMin"))
             Fill(f, "txMin", "0", "txRef", "")
-            Part(Of Button)(f, "btCreate").PerformClick()
+            Click(f, "btCreate")
             Assert.Equal("Value is not correct", Err(f, "ErrorProvider2", "txRef"))
             Assert.Equal("Problems with create.", Err(f, "ErrorProvider2", "cbVariable"))
             Assert.Null(Variable("Level"))
 
             Fill(f, "cbVariable", "Temp", "txSet", "1.2.3")
-            Part(Of Button)(f, "btUpd").PerformClick()
+            Click(f, "btUpd")
             Assert.Equal("Value is not correct", Err(f, "ErrorProvider2", "txSet"))
             Assert.Equal("Problems with update.", Err(f, "ErrorProvider2", "cbVariable"))
             Fill(f, "txSet", "3", "txMin", "9", "txMax", "1")
-            Part(Of Button)(f, "btUpd").PerformClick()
+            Click(f, "btUpd")
             Assert.Equal("Minimum must be less or equal than maximum.", Err(f, "ErrorProvider2", "txMin"))
             Assert.Equal(21.5, Variable("Temp").varValue)
         End Using
@@ -140,7 +140,7 @@ Public Class DeclareLiveTests
         UseStore("Temp DOUBLE 21.5")
         Using f As DeclareLive.DeclareLive = Show(Of DeclareLive.DeclareLive)()
             Fill(f, "cbVariable", "Temp", "txSet", "30.5", "txDesc", "Tank", "txRef", "50", "txRes", "3", "txMin", "-1", "txMax", "90")
-            Part(Of Button)(f, "btUpd").PerformClick()
+            Click(f, "btUpd")
             Assert.Equal("", Err(f, "ErrorProvider2", "cbVariable"))
             Dim v As beWISE.obj_LIST = Variable("Temp")
             Assert.Equal({"30.5", "Tank", "50", "3", "-1", "90"}, {CStr(v.varValue), v.varDescription, CStr(v.varRefreshRate), CStr(v.varResolution), CStr(v.varMinValue), CStr(v.varMaxValue)})
@@ -152,7 +152,7 @@ Public Class DeclareLiveTests
         UseStore("Temp DOUBLE 21.5", "Count INTEGER 42")
         Using f As DeclareLive.DeclareLive = Show(Of DeclareLive.DeclareLive)()
             Fill(f, "cbVariable", "Temp")
-            Part(Of Button)(f, "btDelete").PerformClick()
+            Click(f, "btDelete")
             Assert.Null(Variable("Temp"))
             Assert.NotNull(Variable("Count"))
             Assert.Equal("btCreate", Enabled(f))

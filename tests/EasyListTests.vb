@@ -20,7 +20,7 @@ Public Class EasyListTests
         Using f As EasyList.Form1 = Show(Of EasyList.Form1)()
             Part(Of TextBox)(f, "tFilter").Text = "Te"
             Assert.Equal(3, Rows(f).Length)
-            Part(Of Button)(f, "SetFilter").PerformClick()
+            Click(f, "SetFilter")
             Assert.Equal({"Temp DOUBLE 21.5", "Temp2 INTEGER 1"}, Rows(f))
         End Using
     End Sub

@@ -4,10 +4,6 @@ Public Class EasyLoggerTests
 
     Private Const Stamp As String = "\d{4}\.\d\d\.\d\d \d\d:\d\d:\d\d,\d{1,3},"
 
-    Private Shared Sub Click(ByVal f As Form, ByVal button As String)
-        Part(Of Button)(f, button).PerformClick()
-    End Sub
-
     Private Shared Function NewLog() As String
         Return Path.Combine(Path.GetTempPath(), "log-" & Guid.NewGuid().ToString("N") & ".csv")
     End Function

@@ -15,7 +15,7 @@ Module Helpers
     ''' <summary>
     ''' Points BEWISE_STORE at a new store file holding the variables given as "name type value".
     ''' </summary>
-    Public Function UseStore(ParamArray variables As String()) As String
+    Public Sub UseStore(ParamArray variables As String())
         Dim path As String = IO.Path.Combine(IO.Path.GetTempPath(), "bewise-test-" & Guid.NewGuid().ToString("N") & ".txt")
         Dim lines As New List(Of String) From {CStr(variables.Length + 1)}
         For i As Integer = 0 To variables.Length - 1
@@ -24,8 +24,7 @@ Module Helpers
         Next
         File.WriteAllLines(path, lines)
         Environment.SetEnvironmentVariable("BEWISE_STORE", path)
-        Return path
-    End Function
+    End Sub
 
     ''' <summary>
     ''' The variable as the host holds it now, through a listing object of its own, as another
@@ -64,6 +63,10 @@ Module Helpers
         Loop While DateTime.Now < until
         Return False
     End Function
+
+    Public Sub Click(ByVal form As Form, ByVal button As String)
+        Part(Of Button)(form, button).PerformClick()
+    End Sub
 
     Public Function Show(Of T As {Form, New})() As T
         Dim form As New T

@@ -93,6 +93,19 @@ Public Class obj_LIST
         Return If(v Is Nothing, Nothing, field(v))
     End Function
 
+    ''' <summary>
+    ''' Applies change to the variable at the cursor and stores it; False where there is none.
+    ''' </summary>
+    Private Function ChangeCurrent(ByVal change As Action(Of Variable)) As Boolean
+        Dim handle As Integer = CursorHandle
+        Return Store.Change(StoreFile, Function(s)
+                                           Dim v As Variable = s.Variables.Find(Function(x) x.Handle = handle)
+                                           If v Is Nothing Then Return False
+                                           change(v)
+                                           Return True
+                                       End Function)
+    End Function
+
     Public Function FindFirst() As Boolean
         Return MoveTo(Matching().FirstOrDefault())
     End Function
@@ -148,14 +161,10 @@ Public Class obj_LIST
             End Select
         End Get
         Set(ByVal value As Object)
-            Dim handle As Integer = CursorHandle
-            Store.Change(StoreFile, Function(s)
-                                        Dim v As Variable = s.Variables.Find(Function(x) x.Handle = handle)
-                                        If v Is Nothing Then Return False
-                                        v.Value = Store.ToStored(value, v.Type)
-                                        v.Writes += 1
-                                        Return True
-                                    End Function)
+            ChangeCurrent(Sub(v)
+                              v.Value = Store.ToStored(value, v.Type)
+                              v.Writes += 1
+                          End Sub)
         End Set
     End Property
 
@@ -221,17 +230,13 @@ Public Class obj_LIST
     ''' Sets the properties of the variable at the cursor; False where there is none.
     ''' </summary>
     Public Function SetProperties(ByVal description As String, ByVal refreshRate As Integer, ByVal resolution As Integer, ByVal minValue As Double, ByVal maxValue As Double) As Boolean
-        Dim handle As Integer = CursorHandle
-        Return Store.Change(StoreFile, Function(s)
-                                           Dim v As Variable = s.Variables.Find(Function(x) x.Handle = handle)
-                                           If v Is Nothing Then Return False
-                                           v.Description = description
-                                           v.RefreshRate = refreshRate
-                                           v.Resolution = resolution
-                                           v.MinValue = minValue
-                                           v.MaxValue = maxValue
-                                           Return True
-                                       End Function)
+        Return ChangeCurrent(Sub(v)
+                                 v.Description = description
+                                 v.RefreshRate = refreshRate
+                                 v.Resolution = resolution
+                                 v.MinValue = minValue
+                                 v.MaxValue = maxValue
+                             End Sub)
     End Function
 
     ''' <summary>
