@@ -68,8 +68,14 @@ Module Helpers
         Part(Of Button)(form, button).PerformClick()
     End Sub
 
+    ''' <summary>
+    ''' Shows a new form of a full edition: the stand-in answers with the base edition, which
+    ''' the edition check in Load refuses, so the form's own Info is set to product id 3 first.
+    ''' </summary>
     Public Function Show(Of T As {Form, New})() As T
         Dim form As New T
+        Dim info As Object = form.GetType().GetField("beWiseInfo", Members).GetValue(form)
+        info.GetType().GetField("_beWISE_ProductId", Members).SetValue(info, 3)
         form.Show()
         Application.DoEvents()
         Return form

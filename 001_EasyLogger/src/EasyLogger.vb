@@ -82,6 +82,7 @@ Public Class EasyLogger
       ' A product id below 3 shows a message, and End stops the whole application before any
       ' control is set up.
       If beWiseInfo.beWISE_ProductId < 3 Then
+         Timer1.Enabled = False : Timer2.Enabled = False
          MsgBox("This tool cannot be used with the beWISE " + beWiseInfo.beWISE_ProductName.ToString + " Version")
          End
       Else

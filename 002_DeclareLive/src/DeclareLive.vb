@@ -82,6 +82,7 @@ Public Class DeclareLive
         ' A product id below 3 shows the message, and End then stops the whole application before
         ' any further setup runs.
         If beWiseInfo.beWISE_ProductId < 3 Then
+            Timer2.Enabled = False
             MsgBox("This tool cannot be used with the beWISE " & beWiseInfo.beWISE_ProductName & " Version")
             End
         End If
