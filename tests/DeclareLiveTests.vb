@@ -29,22 +29,28 @@ Public Class DeclareLiveTests
 
     <Fact>
     Public Sub D2_RowFollowsWritesOfItsVariable()
-        UseStore("Temp DOUBLE 21.5", "Count INTEGER 42")
+        UseStore("Temp DOUBLE 21.5", "Count INTEGER 42", "Temperature INTEGER 5")
         Using f As DeclareLive.DeclareLive = Show(Of DeclareLive.DeclareLive)()
             f.cb_V(7).SelectedItem = "Temp"
             Assert.Equal("DOUBLE", f.cb_ty(7).Text)
             Assert.Equal("21.5", f.cb_val(7).Text)
             Variable("Temp").varValue = 30.25
             Assert.True(WaitFor(Function() f.cb_val(7).Text = "30.25"))
+            ' Another program deletes Temp; the filter still returns Temperature, which no row names.
+            Variable("Temp").DELETE()
+            Assert.False(WaitFor(Function() f.cb_val(7).Text = "5", 1))
+            f.cb_V(8).SelectedItem = "Temp"
+            Assert.Equal(".", f.cb_ty(8).Text)
         End Using
     End Sub
 
     <Fact>
     Public Sub D3_SetWritesEveryFilledRow()
-        UseStore("Count INTEGER 42", "Name STRING old")
+        UseStore("Count INTEGER 42", "Name STRING old", "Temp DOUBLE 21.5", "Temperature INTEGER 5")
         Using f As DeclareLive.DeclareLive = Show(Of DeclareLive.DeclareLive)()
             f.cb_V(1).Text = "Count"
             f.cb_V(2).Text = "Name"
+            f.cb_V(3).Text = "Temp"
             Dim key As New KeyPressEventArgs("a"c)
             Raise(f.cb_S(1), "OnKeyPress", key)
             Assert.Equal(ChrW(0), key.KeyChar)
@@ -53,9 +59,12 @@ Public Class DeclareLiveTests
             Assert.Equal("a"c, key.KeyChar)
             f.cb_S(1).Text = "7"
             f.cb_S(2).Text = "new"
-            Click(f, "btSet")
+            f.cb_S(3).Text = "2.5"
+            InGerman(Sub() Click(f, "btSet"))
             Assert.Equal(7, Variable("Count").varValue)
             Assert.Equal("new", Variable("Name").varValue)
+            Assert.Equal(2.5, Variable("Temp").varValue)
+            Assert.Equal(5, Variable("Temperature").varValue)
             Assert.True(WaitFor(Function() f.cb_val(1).Text = "7"))
         End Using
     End Sub
@@ -64,15 +73,15 @@ Public Class DeclareLiveTests
     Public Sub SetChecksEveryRowBeforeWritingAny()
         UseStore("Count INTEGER 42", "Temp DOUBLE 21.5")
         Using f As DeclareLive.DeclareLive = Show(Of DeclareLive.DeclareLive)()
-            Dim rows = {"Count", "Count", "Temp", "Temp", "Temp", ""}
-            Dim texts = {"9", "4.2", "42", "x", "1.2.3", "5"}
+            Dim rows = {"Count", "Count", "Count", "Temp", "Temp", ""}
+            Dim texts = {"9", "4.2", "9999999999", "x", "1.2.3", "5"}
             For i As Integer = 0 To 5
                 f.cb_V(i + 1).Text = rows(i)
                 f.cb_S(i + 1).Text = texts(i)
             Next
             Click(f, "btSet")
             Dim errors = Enumerable.Range(1, 6).Select(Function(i) Err(f, "ErrorProvider1", "cb_S" & i)).ToArray()
-            Assert.Equal({"", "Not the same type as the beWISE variable {DOUBLE}", "Not the same type as the beWISE variable {INTEGER}",
+            Assert.Equal({"", "Not the same type as the beWISE variable {DOUBLE}", "Not the same type as the beWISE variable {DOUBLE}",
                           "Not the same type as the beWISE variable {STRING}", "Not the same type as the beWISE variable {UNKNOWN}",
                           "No beWISE variable name set"}, errors)
             Assert.Equal(42, Variable("Count").varValue)
@@ -85,7 +94,7 @@ Public Class DeclareLiveTests
         Variable("Temp").SetProperties("Tank", 100, 2, -5, 80)
         Using f As DeclareLive.DeclareLive = Show(Of DeclareLive.DeclareLive)()
             Assert.Equal("", Enabled(f))
-            Fill(f, "cbVariable", "Temp")
+            InGerman(Sub() Fill(f, "cbVariable", "Temp"))
             Assert.Equal({"DOUBLE", "21.5", "Tank", "100", "2", "-5", "80"}, {"cbType", "txSet", "txDesc", "txRef", "txRes", "txMin", "txMax"}.Select(Function(b) Part(Of Control)(f, b).Text))
             Assert.Equal("btUpd btDelete", Enabled(f))
             Fill(f, "cbVariable", "Tempo")
@@ -100,7 +109,7 @@ Public Class DeclareLiveTests
         Using f As DeclareLive.DeclareLive = Show(Of DeclareLive.DeclareLive)()
             For Each created In {({"Level", "INTEGER", "12"}), ({"Speed", "DOUBLE", "2.5"}), ({"Mode", "STRING", "auto"})}
                 Fill(f, "cbVariable", created(0), "cbType", created(1), "txSet", created(2), "txDesc", "d", "txRef", "10", "txRes", "1", "txMax", "100")
-                Click(f, "btCreate")
+                InGerman(Sub() Click(f, "btCreate"))
                 Assert.Equal("", Err(f, "ErrorProvider2", "cbVariable"))
                 Assert.Equal("btUpd btDelete", Enabled(f))
                 Dim v As beWISE.obj_LIST = Variable(created(0))
@@ -122,13 +131,19 @@ Public Class DeclareLiveTests
             Click(f, "btCreate")
             Assert.Equal("Value is not correct", Err(f, "ErrorProvider2", "txRef"))
             Assert.Equal("Problems with create.", Err(f, "ErrorProvider2", "cbVariable"))
+            Fill(f, "txRef", "0", "txMin", "")
+            Click(f, "btCreate")
+            Assert.Equal("Value is not correct", Err(f, "ErrorProvider2", "txMin"))
             Assert.Null(Variable("Level"))
 
             Fill(f, "cbVariable", "Temp", "txSet", "1.2.3")
             Click(f, "btUpd")
             Assert.Equal("Value is not correct", Err(f, "ErrorProvider2", "txSet"))
             Assert.Equal("Problems with update.", Err(f, "ErrorProvider2", "cbVariable"))
-            Fill(f, "txSet", "3", "txMin", "9", "txMax", "1")
+            Fill(f, "txSet", "3", "txMax", "1.2.3")
+            Click(f, "btUpd")
+            Assert.Equal("Value is not correct", Err(f, "ErrorProvider2", "txMax"))
+            Fill(f, "txMin", "9", "txMax", "1")
             Click(f, "btUpd")
             Assert.Equal("Minimum must be less or equal than maximum.", Err(f, "ErrorProvider2", "txMin"))
             Assert.Equal(21.5, Variable("Temp").varValue)
@@ -137,25 +152,33 @@ Public Class DeclareLiveTests
 
     <Fact>
     Public Sub D6_UpdatesValueAndProperties()
-        UseStore("Temp DOUBLE 21.5")
+        UseStore("Temp DOUBLE 21.5", "Temperature INTEGER 5")
         Using f As DeclareLive.DeclareLive = Show(Of DeclareLive.DeclareLive)()
             Fill(f, "cbVariable", "Temp", "txSet", "30.5", "txDesc", "Tank", "txRef", "50", "txRes", "3", "txMin", "-1", "txMax", "90")
-            Click(f, "btUpd")
+            InGerman(Sub() Click(f, "btUpd"))
             Assert.Equal("", Err(f, "ErrorProvider2", "cbVariable"))
             Dim v As beWISE.obj_LIST = Variable("Temp")
             Assert.Equal({"30.5", "Tank", "50", "3", "-1", "90"}, {CStr(v.varValue), v.varDescription, CStr(v.varRefreshRate), CStr(v.varResolution), CStr(v.varMinValue), CStr(v.varMaxValue)})
+            v.DELETE()
+            Click(f, "btUpd")
+            Assert.Equal("Problems with update.", Err(f, "ErrorProvider2", "cbVariable"))
+            Assert.Equal(5, Variable("Temperature").varValue)
         End Using
     End Sub
 
     <Fact>
     Public Sub D7_DeletesTheVariable()
-        UseStore("Temp DOUBLE 21.5", "Count INTEGER 42")
+        UseStore("Temp DOUBLE 21.5", "Count INTEGER 42", "Counter INTEGER 1")
         Using f As DeclareLive.DeclareLive = Show(Of DeclareLive.DeclareLive)()
             Fill(f, "cbVariable", "Temp")
             Click(f, "btDelete")
             Assert.Null(Variable("Temp"))
             Assert.NotNull(Variable("Count"))
             Assert.Equal("btCreate", Enabled(f))
+            Fill(f, "cbVariable", "Count")
+            Variable("Count").DELETE()
+            Click(f, "btDelete")
+            Assert.NotNull(Variable("Counter"))
         End Using
     End Sub
 

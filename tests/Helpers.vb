@@ -64,6 +64,19 @@ Module Helpers
         Return False
     End Function
 
+    ''' <summary>
+    ''' Runs action under de-DE, a culture whose decimal separator is a comma.
+    ''' </summary>
+    Public Sub InGerman(ByVal action As Action)
+        Dim culture As Globalization.CultureInfo = Threading.Thread.CurrentThread.CurrentCulture
+        Threading.Thread.CurrentThread.CurrentCulture = New Globalization.CultureInfo("de-DE")
+        Try
+            action()
+        Finally
+            Threading.Thread.CurrentThread.CurrentCulture = culture
+        End Try
+    End Sub
+
     Public Sub Click(ByVal form As Form, ByVal button As String)
         Part(Of Button)(form, button).PerformClick()
     End Sub

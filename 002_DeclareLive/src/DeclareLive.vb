@@ -189,10 +189,10 @@ Public Class DeclareLive
                     ' gives STRING, and 1 or 3 give an empty string. For example, varType 2
                     ' becomes Choose(3, ...), which is "DOUBLE".
                     cbType.Text = Choose(MyList.varType + 1, "INTEGER", "", "DOUBLE", "", "STRING")
-                    txSet.Text = MyList.varValue
+                    txSet.Text = Convert.ToString(MyList.varValue, CultureInfo.InvariantCulture)
                     txDesc.Text = MyList.varDescription
-                    txMax.Text = MyList.varMaxValue
-                    txMin.Text = MyList.varMinValue
+                    txMax.Text = MyList.varMaxValue.ToString(CultureInfo.InvariantCulture)
+                    txMin.Text = MyList.varMinValue.ToString(CultureInfo.InvariantCulture)
                     txRef.Text = MyList.varRefreshRate
                     txRes.Text = MyList.varResolution
 
@@ -237,7 +237,7 @@ Public Class DeclareLive
 
         ErrorProvider2.Clear()
 
-        If Convert.ToDouble(txMin.Text) > Convert.ToDouble(txMax.Text) Then
+        If Val(txMin.Text) > Val(txMax.Text) Then
             ErrorProvider2.SetError(txMin, "Minimum must be less or equal than maximum.")
             Exit Sub
         End If
@@ -260,8 +260,8 @@ Public Class DeclareLive
                     ans = MyList.SetProperties(txDesc.Text, Convert.ToInt32(txRef.Text), Convert.ToInt32(txRes.Text), Convert.ToDouble(txMin.Text), Convert.ToDouble(txMax.Text))
 
                 Case "DOUBLE"
-                    MyList.Create(cbVariable.Text, enum_TYPES.PIW_DOUBLE_VAR, Convert.ToDouble(txSet.Text))
-                    ans = MyList.SetProperties(txDesc.Text, Convert.ToInt32(txRef.Text), Convert.ToInt32(txRes.Text), Convert.ToDouble(txMin.Text), Convert.ToDouble(txMax.Text))
+                    MyList.Create(cbVariable.Text, enum_TYPES.PIW_DOUBLE_VAR, Convert.ToDouble(txSet.Text, CultureInfo.InvariantCulture))
+                    ans = MyList.SetProperties(txDesc.Text, Convert.ToInt32(txRef.Text), Convert.ToInt32(txRes.Text), Convert.ToDouble(txMin.Text, CultureInfo.InvariantCulture), Convert.ToDouble(txMax.Text, CultureInfo.InvariantCulture))
             End Select
         End If
 
@@ -279,8 +279,8 @@ Public Class DeclareLive
         End If
     End Sub
     ''' <summary>
-    ''' Deletes the first variable the filter finds for the typed name and returns the manager to
-    ''' create mode.
+    ''' Deletes the variable of the typed name, passing over the others that the filter returns, and
+    ''' returns the manager to create mode.
     ''' </summary>
     Private Sub btDelete_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btDelete.Click
         ' Because ans starts True, a name with no match shows no error and the buttons still
@@ -290,6 +290,9 @@ Public Class DeclareLive
         ErrorProvider2.Clear()
         MyList.Filter = cbVariable.Text
         If MyList.FindFirst() Then
+            Do While MyList.varIsValid AndAlso MyList.varName <> cbVariable.Text
+                MyList.FindNext()
+            Loop
             ans = MyList.DELETE()
         End If
 
@@ -303,19 +306,22 @@ Public Class DeclareLive
         End If
     End Sub
     ''' <summary>
-    ''' Writes the new value and properties to the first match for the typed name. It runs the same
+    ''' Writes the new value and properties to the variable of the typed name. It runs the same
     ''' range check and field checks as create, but leaves the button states as they are.
     ''' </summary>
     Private Sub btUpd_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btUpd.Click
         Dim ans As Boolean
 
         ErrorProvider2.Clear()
-        If Convert.ToDouble(txMin.Text) > Convert.ToDouble(txMax.Text) Then
+        If Val(txMin.Text) > Val(txMax.Text) Then
             ErrorProvider2.SetError(txMin, "Minimum must be less or equal than maximum.")
             Exit Sub
         End If
         MyList.Filter = cbVariable.Text
         If MyList.FindFirst() Then
+            Do While MyList.varIsValid AndAlso MyList.varName <> cbVariable.Text
+                MyList.FindNext()
+            Loop
             If Check1(txSet) And Check1(txMax) And Check1(txMin) And Check2(txRef) And Check2(txRes) Then
                 Select Case cbType.Text
                     Case "STRING"
@@ -327,8 +333,8 @@ Public Class DeclareLive
                         MyList.varValue = Convert.ToInt32(txSet.Text)
                         ans = MyList.SetProperties(txDesc.Text, Convert.ToInt32(txRef.Text), Convert.ToInt32(txRes.Text), Convert.ToDouble(txMin.Text), Convert.ToDouble(txMax.Text))
                     Case "DOUBLE"
-                        MyList.varValue = Convert.ToDouble(txSet.Text)
-                        ans = MyList.SetProperties(txDesc.Text, Convert.ToInt32(txRef.Text), Convert.ToInt32(txRes.Text), Convert.ToDouble(txMin.Text), Convert.ToDouble(txMax.Text))
+                        MyList.varValue = Convert.ToDouble(txSet.Text, CultureInfo.InvariantCulture)
+                        ans = MyList.SetProperties(txDesc.Text, Convert.ToInt32(txRef.Text), Convert.ToInt32(txRes.Text), Convert.ToDouble(txMin.Text, CultureInfo.InvariantCulture), Convert.ToDouble(txMax.Text, CultureInfo.InvariantCulture))
                 End Select
             End If
         End If
@@ -438,7 +444,7 @@ L0:
                 Dim myDouble As Double
 
                 On Error GoTo L1
-                myDouble = Convert.ToDouble(element.Text)
+                myDouble = Convert.ToDouble(element.Text, CultureInfo.InvariantCulture)
                 On Error Resume Next
                 Exit Select
 L1:
@@ -528,9 +534,9 @@ L0:
                 Else
                     If cb_ty(i).Text <> "STRING" Then
                         ' Type check for non-string rows: the typed text must classify, through
-                        ' beType, as the row's shown type.
+                        ' beType, as the row's shown type; a whole number also serves a DOUBLE row.
                         type = beType(cb_S(i).Text)
-                        If type <> cb_ty(i).Text Then
+                        If type <> cb_ty(i).Text And Not (type = "INTEGER" And cb_ty(i).Text = "DOUBLE") Then
                             ErrorProvider1.SetError(cb_S(i), "Not the same type as the beWISE variable {" & type & "}")
                             ans = False
                         End If
@@ -544,21 +550,23 @@ L0:
             For i = 1 To cb_VmaxIndex
                 If cb_S(i).Text <> "" Then
 
-                    ' Uses the shared MyList, not the row's T_cb object, and writes to every
-                    ' variable the filter returns for the row's name.
+                    ' Uses the shared MyList, not the row's T_cb object, and writes only to the
+                    ' variable of the row's name among those that the filter returns.
                     MyList.Filter = cb_V(i).Text
                     If MyList.FindFirst() Then
                         Do While MyList.varIsValid
                             ' The conversion follows the variable's own runtime type, not the type
                             ' label text.
-                            Select Case MyList.varType
-                                Case enum_TYPES.PIW_DOUBLE_VAR
-                                    MyList.varValue = Convert.ToDouble(cb_S(i).Text)
-                                Case enum_TYPES.PIW_INTEGER_VAR
-                                    MyList.varValue = Convert.ToInt32(cb_S(i).Text)
-                                Case enum_TYPES.PIW_STRING_VAR
-                                    MyList.varValue = cb_S(i).Text
-                            End Select
+                            If MyList.varName = cb_V(i).Text Then
+                                Select Case MyList.varType
+                                    Case enum_TYPES.PIW_DOUBLE_VAR
+                                        MyList.varValue = Convert.ToDouble(cb_S(i).Text, CultureInfo.InvariantCulture)
+                                    Case enum_TYPES.PIW_INTEGER_VAR
+                                        MyList.varValue = Convert.ToInt32(cb_S(i).Text)
+                                    Case enum_TYPES.PIW_STRING_VAR
+                                        MyList.varValue = cb_S(i).Text
+                                End Select
+                            End If
                             MyList.FindNext()
                         Loop
                     End If
@@ -601,10 +609,10 @@ L0:
 
     ''' <summary>
     ''' Raised by the row's listing object. It reloads the value and type labels from the first
-    ''' entry matching the row's filter.
+    ''' entry matching the row's filter, when that entry is the row's own variable.
     ''' </summary>
     Private Sub T_cb1_Changed() Handles T_cb1.Changed
-        If T_cb1.FindFirst() Then
+        If T_cb1.FindFirst() AndAlso T_cb1.varName = cb_V1.Text Then
             cb_val1.Text = T_cb1.varValue
             cb_ty1.Text = Choose(T_cb1.varType + 1, "INTEGER", "", "DOUBLE", "", "STRING")
         End If
@@ -613,12 +621,12 @@ L0:
     ''' <summary>
     ''' Narrows the row's listing object to the chosen name, shows its type and value, and clears
     ''' the set box so a value typed for the earlier variable is not written to the new one. With no
-    ''' match, both labels show ".".
+    ''' match of the exact name, both labels show ".".
     ''' </summary>
     Private Sub cb_V1_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles cb_V1.TextChanged, cb_V1.SelectedIndexChanged
 
         T_cb1.Filter = cb_V1.Text
-        If T_cb1.FindFirst() Then
+        If T_cb1.FindFirst() AndAlso T_cb1.varName = cb_V1.Text Then
             cb_ty1.Text = Choose(T_cb1.varType + 1, "INTEGER", "", "DOUBLE", "", "STRING")
             cb_val1.Text = T_cb1.varValue
             cb_S1.Text = ""
@@ -633,7 +641,7 @@ L0:
     ''' Row 2 counterpart of T_cb1_Changed.
     ''' </summary>
     Private Sub T_cb2_Changed() Handles T_cb2.Changed
-        If T_cb2.FindFirst() Then
+        If T_cb2.FindFirst() AndAlso T_cb2.varName = cb_V2.Text Then
             cb_val2.Text = T_cb2.varValue
             cb_ty2.Text = Choose(T_cb2.varType + 1, "INTEGER", "", "DOUBLE", "", "STRING")
         End If
@@ -645,7 +653,7 @@ L0:
     Private Sub cb_V2_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles cb_V2.TextChanged, cb_V2.SelectedIndexChanged
 
         T_cb2.Filter = cb_V2.Text
-        If T_cb2.FindFirst() Then
+        If T_cb2.FindFirst() AndAlso T_cb2.varName = cb_V2.Text Then
             cb_ty2.Text = Choose(T_cb2.varType + 1, "INTEGER", "", "DOUBLE", "", "STRING")
             cb_val2.Text = T_cb2.varValue
             cb_S2.Text = ""
@@ -659,7 +667,7 @@ L0:
 
     End Sub
     Private Sub T_cb3_Changed() Handles T_cb3.Changed
-        If T_cb3.FindFirst() Then
+        If T_cb3.FindFirst() AndAlso T_cb3.varName = cb_V3.Text Then
             cb_val3.Text = T_cb3.varValue
             cb_ty3.Text = Choose(T_cb3.varType + 1, "INTEGER", "", "DOUBLE", "", "STRING")
         End If
@@ -668,7 +676,7 @@ L0:
     Private Sub cb_V3_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles cb_V3.TextChanged, cb_V3.SelectedIndexChanged
 
         T_cb3.Filter = cb_V3.Text
-        If T_cb3.FindFirst() Then
+        If T_cb3.FindFirst() AndAlso T_cb3.varName = cb_V3.Text Then
             cb_ty3.Text = Choose(T_cb3.varType + 1, "INTEGER", "", "DOUBLE", "", "STRING")
             cb_val3.Text = T_cb3.varValue
             cb_S3.Text = ""
@@ -680,7 +688,7 @@ L0:
 
     End Sub
     Private Sub T_cb4_Changed() Handles T_cb4.Changed
-        If T_cb4.FindFirst() Then
+        If T_cb4.FindFirst() AndAlso T_cb4.varName = cb_V4.Text Then
             cb_val4.Text = T_cb4.varValue
             cb_ty4.Text = Choose(T_cb4.varType + 1, "INTEGER", "", "DOUBLE", "", "STRING")
         End If
@@ -689,7 +697,7 @@ L0:
     Private Sub cb_V4_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles cb_V4.TextChanged, cb_V4.SelectedIndexChanged
 
         T_cb4.Filter = cb_V4.Text
-        If T_cb4.FindFirst() Then
+        If T_cb4.FindFirst() AndAlso T_cb4.varName = cb_V4.Text Then
             cb_ty4.Text = Choose(T_cb4.varType + 1, "INTEGER", "", "DOUBLE", "", "STRING")
             cb_val4.Text = T_cb4.varValue
             cb_S4.Text = ""
@@ -701,7 +709,7 @@ L0:
 
     End Sub
     Private Sub T_cb5_Changed() Handles T_cb5.Changed
-        If T_cb5.FindFirst() Then
+        If T_cb5.FindFirst() AndAlso T_cb5.varName = cb_V5.Text Then
             cb_val5.Text = T_cb5.varValue
             cb_ty5.Text = Choose(T_cb5.varType + 1, "INTEGER", "", "DOUBLE", "", "STRING")
         End If
@@ -710,7 +718,7 @@ L0:
     Private Sub cb_V5_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles cb_V5.TextChanged, cb_V5.SelectedIndexChanged
 
         T_cb5.Filter = cb_V5.Text
-        If T_cb5.FindFirst() Then
+        If T_cb5.FindFirst() AndAlso T_cb5.varName = cb_V5.Text Then
             cb_ty5.Text = Choose(T_cb5.varType + 1, "INTEGER", "", "DOUBLE", "", "STRING")
             cb_val5.Text = T_cb5.varValue
             cb_S5.Text = ""
@@ -722,7 +730,7 @@ L0:
 
     End Sub
     Private Sub T_cb6_Changed() Handles T_cb6.Changed
-        If T_cb6.FindFirst() Then
+        If T_cb6.FindFirst() AndAlso T_cb6.varName = cb_V6.Text Then
             cb_val6.Text = T_cb6.varValue
             cb_ty6.Text = Choose(T_cb6.varType + 1, "INTEGER", "", "DOUBLE", "", "STRING")
         End If
@@ -731,7 +739,7 @@ L0:
     Private Sub cb_V6_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles cb_V6.TextChanged, cb_V6.SelectedIndexChanged
 
         T_cb6.Filter = cb_V6.Text
-        If T_cb6.FindFirst() Then
+        If T_cb6.FindFirst() AndAlso T_cb6.varName = cb_V6.Text Then
             cb_ty6.Text = Choose(T_cb6.varType + 1, "INTEGER", "", "DOUBLE", "", "STRING")
             cb_val6.Text = T_cb6.varValue
             cb_S6.Text = ""
@@ -743,7 +751,7 @@ L0:
 
     End Sub
     Private Sub T_cb7_Changed() Handles T_cb7.Changed
-        If T_cb7.FindFirst() Then
+        If T_cb7.FindFirst() AndAlso T_cb7.varName = cb_V7.Text Then
             cb_val7.Text = T_cb7.varValue
             cb_ty7.Text = Choose(T_cb7.varType + 1, "INTEGER", "", "DOUBLE", "", "STRING")
         End If
@@ -752,7 +760,7 @@ L0:
     Private Sub cb_V7_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles cb_V7.TextChanged, cb_V7.SelectedIndexChanged
 
         T_cb7.Filter = cb_V7.Text
-        If T_cb7.FindFirst() Then
+        If T_cb7.FindFirst() AndAlso T_cb7.varName = cb_V7.Text Then
             cb_ty7.Text = Choose(T_cb7.varType + 1, "INTEGER", "", "DOUBLE", "", "STRING")
             cb_val7.Text = T_cb7.varValue
             cb_S7.Text = ""
@@ -765,7 +773,7 @@ L0:
     End Sub
 
     Private Sub T_cb8_Changed() Handles T_cb8.Changed
-        If T_cb8.FindFirst() Then
+        If T_cb8.FindFirst() AndAlso T_cb8.varName = cb_V8.Text Then
             cb_val8.Text = T_cb8.varValue
             cb_ty8.Text = Choose(T_cb8.varType + 1, "INTEGER", "", "DOUBLE", "", "STRING")
         End If
@@ -774,7 +782,7 @@ L0:
     Private Sub cb_V8_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles cb_V8.TextChanged, cb_V8.SelectedIndexChanged
 
         T_cb8.Filter = cb_V8.Text
-        If T_cb8.FindFirst() Then
+        If T_cb8.FindFirst() AndAlso T_cb8.varName = cb_V8.Text Then
             cb_ty8.Text = Choose(T_cb8.varType + 1, "INTEGER", "", "DOUBLE", "", "STRING")
             cb_val8.Text = T_cb8.varValue
             cb_S8.Text = ""
@@ -786,7 +794,7 @@ L0:
 
     End Sub
     Private Sub T_cb9_Changed() Handles T_cb9.Changed
-        If T_cb9.FindFirst() Then
+        If T_cb9.FindFirst() AndAlso T_cb9.varName = cb_V9.Text Then
             cb_val9.Text = T_cb9.varValue
             cb_ty9.Text = Choose(T_cb9.varType + 1, "INTEGER", "", "DOUBLE", "", "STRING")
         End If
@@ -795,7 +803,7 @@ L0:
     Private Sub cb_V9_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles cb_V9.TextChanged, cb_V9.SelectedIndexChanged
 
         T_cb9.Filter = cb_V9.Text
-        If T_cb9.FindFirst() Then
+        If T_cb9.FindFirst() AndAlso T_cb9.varName = cb_V9.Text Then
             cb_ty9.Text = Choose(T_cb9.varType + 1, "INTEGER", "", "DOUBLE", "", "STRING")
             cb_val9.Text = T_cb9.varValue
             cb_S9.Text = ""
@@ -810,7 +818,7 @@ L0:
     ''' Last row's refresh; it has the same shape as every other row and uses index 10.
     ''' </summary>
     Private Sub T_cb10_Changed() Handles T_cb10.Changed
-        If T_cb10.FindFirst() Then
+        If T_cb10.FindFirst() AndAlso T_cb10.varName = cb_V10.Text Then
             cb_val10.Text = T_cb10.varValue
             cb_ty10.Text = Choose(T_cb10.varType + 1, "INTEGER", "", "DOUBLE", "", "STRING")
         End If
@@ -823,7 +831,7 @@ L0:
     Private Sub cb_V10_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles cb_V10.TextChanged, cb_V10.SelectedIndexChanged
 
         T_cb10.Filter = cb_V10.Text
-        If T_cb10.FindFirst() Then
+        If T_cb10.FindFirst() AndAlso T_cb10.varName = cb_V10.Text Then
             cb_ty10.Text = Choose(T_cb10.varType + 1, "INTEGER", "", "DOUBLE", "", "STRING")
             cb_val10.Text = T_cb10.varValue
             cb_S10.Text = ""
@@ -955,8 +963,9 @@ L0:
 
     ''' <summary>
     ''' Classifies text as INTEGER (digits only), DOUBLE (digits and dots), STRING, or UNKNOWN. For
-    ''' example, "42" gives INTEGER, "4.2" gives DOUBLE, "-4" gives STRING, and "1.2.3" passes
-    ''' gotDouble but fails IsNumeric, so it gives UNKNOWN.
+    ''' example, "42" gives INTEGER, "4.2" gives DOUBLE, "-4" gives STRING, "9999999999" is too large
+    ''' for an INTEGER and gives DOUBLE, and "1.2.3" passes gotDouble but does not parse, so it gives
+    ''' UNKNOWN.
     ''' </summary>
     Private Function beType(ByVal Value As String) As String
         Dim ans As String
@@ -967,8 +976,10 @@ L0:
             If gotDouble(Value) Then ans = "DOUBLE"
         End If
 
-        ' The IsNumeric check catches digit-and-dot text that still does not form a number.
-        If ((ans = "DOUBLE") Or (ans = "INTEGER")) AndAlso Not IsNumeric(Value) Then ans = "UNKNOWN"
+        ' The parse, with a dot as the decimal point, catches digit-and-dot text that still does not
+        ' form a number.
+        If ans = "INTEGER" AndAlso Not Integer.TryParse(Value, Nothing) Then ans = "DOUBLE"
+        If ((ans = "DOUBLE") Or (ans = "INTEGER")) AndAlso Not Double.TryParse(Value, NumberStyles.Float, CultureInfo.InvariantCulture, Nothing) Then ans = "UNKNOWN"
         Return ans
     End Function
     ''' <summary>
