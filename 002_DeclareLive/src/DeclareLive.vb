@@ -1,7 +1,7 @@
 Imports beWISE
-Imports beWISE.beWISE_Functions
+Imports beWISE.Functions
 Imports beWISE.beWISE_Constants
-Imports beWISE.beWISE_Info
+Imports beWISE.Info
 
 
 ''' <summary>
