@@ -77,7 +77,7 @@ Public Class EasyLogger
    Public WithEvents RefreshMyTriggerL As beWISE.obj_LIST
 
 
-   Private Sub Form1_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+   Private Sub EasyLogger_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
 
       ' A product id below 3 shows a message, and End stops the whole application before any
       ' control is set up.
@@ -553,7 +553,7 @@ ErrorHandler:
    End Sub
 
 
-   Private Sub TrackBar1_Scroll(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles tbSlider.Scroll
+   Private Sub tbSlider_Scroll(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles tbSlider.Scroll
       ' slider for the LOGGING interval
 
       Timer1.Interval = OneInterval * tbSlider.Value      ' recalculate in steps of OneInterval (e.g. 500 or 750 msec)

@@ -75,7 +75,7 @@ Public Class DeclareLive
     ''' them. cb_init must assign MyList before form_init reads its counts. The T_cb objects must be
     ''' created before their filters are set.
     ''' </summary>
-    Private Sub Form1_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub DeclareLive_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Dim MyPath As String
 
 
@@ -431,23 +431,23 @@ Public Class DeclareLive
             Case "INTEGER"
                 Dim myInt As Integer
 
-                ' Classic VB error handling: a conversion failure jumps to L0, so an empty or
+                ' Classic VB error handling: a conversion failure jumps to NotInteger, so an empty or
                 ' unparsable box ends up marked and returns False.
-                On Error GoTo L0
+                On Error GoTo NotInteger
                 myInt = Convert.ToInt32(element.Text)
                 On Error Resume Next
                 Exit Select
-L0:
+NotInteger:
                 ErrorProvider2.SetError(element, "Value is not correct")
                 Check1 = False
             Case "DOUBLE"
                 Dim myDouble As Double
 
-                On Error GoTo L1
+                On Error GoTo NotDouble
                 myDouble = Convert.ToDouble(element.Text, CultureInfo.InvariantCulture)
                 On Error Resume Next
                 Exit Select
-L1:
+NotDouble:
                 ErrorProvider2.SetError(element, "Value is not correct")
                 Check1 = False
 
@@ -464,11 +464,11 @@ L1:
         'Throws exceptions
         Dim myInt As Integer
 
-        On Error GoTo L0
+        On Error GoTo NotInteger
         myInt = Convert.ToInt32(element.Text)
         On Error Resume Next
         Exit Function
-L0:
+NotInteger:
         ErrorProvider2.SetError(element, "Value is not correct")
         Check2 = False
         On Error Resume Next

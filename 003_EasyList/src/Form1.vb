@@ -119,16 +119,16 @@ Public Class Form1
 
         Dim i As Integer
         For i = 0 To ListView1.Items.Count - 1
-            Dim mylist2 As ListViewItem = ListView1.Items.Item(i)
+            Dim row As ListViewItem = ListView1.Items.Item(i)
 
             ' The handle stored in the row's Tag by PopulateList moves MyList onto that variable.
             ' Rows whose handle is no longer found keep their old value.
-            If MyList.FindHandle(CInt(mylist2.Tag)) Then ' updates the mylist object with the var having the right handle
+            If MyList.FindHandle(CInt(row.Tag)) Then ' updates the mylist object with the var having the right handle
 
                 ' The cell is written only when its text differs, so unchanged rows are not
                 ' redrawn on every tick.
-                If mylist2.SubItems.Item(2).Text <> CStr(MyList.varValue) Then
-                    mylist2.SubItems.Item(2).Text = CStr(MyList.varValue)
+                If row.SubItems.Item(2).Text <> CStr(MyList.varValue) Then
+                    row.SubItems.Item(2).Text = CStr(MyList.varValue)
 
                 End If
 
