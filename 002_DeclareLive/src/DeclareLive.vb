@@ -486,7 +486,7 @@ NotInteger:
     ''' </summary>
     Private Sub KeyPressX(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles cb_S1.KeyPress, cb_S7.KeyPress, cb_S6.KeyPress, cb_S5.KeyPress, cb_S4.KeyPress, cb_S3.KeyPress, cb_S2.KeyPress, cb_S10.KeyPress, cb_S9.KeyPress, cb_S8.KeyPress
         Dim index As Int16
-        Dim i As Int16 = CType(CType(sender, TextBox).Name.ToLower.IndexOf("cb_s"), Short)
+        Dim i As Int16 = CType(sender, TextBox).Name.ToLower.IndexOf("cb_s")
         Dim Code As String
 
         If i = 0 Then
@@ -583,7 +583,7 @@ NotInteger:
     ''' </summary>
     Private Sub cb_V_DropDown(ByVal sender As Object, ByVal e As System.EventArgs) Handles cb_V6.DropDown, cb_V3.DropDown, cb_V1.DropDown, cb_V10.DropDown, cb_V4.DropDown, cb_V9.DropDown, cb_V8.DropDown, cb_V7.DropDown, cb_V5.DropDown, cb_V2.DropDown
         Dim index As Int16
-        Dim i As Int16 = CType(CType(sender, ComboBox).Name.ToLower.IndexOf("cb_v"), Short)
+        Dim i As Int16 = CType(sender, ComboBox).Name.ToLower.IndexOf("cb_v")
         Dim Code As String
 
         If i = 0 Then
