@@ -15,7 +15,7 @@ Public Class DeclareLiveTests
     End Function
 
     <Fact>
-    Public Sub D1_StartListsEveryVariableInEachRow()
+    Public Sub StartListsEveryVariableInEachRow()
         UseStore("Temp DOUBLE 21.5", "Count INTEGER 42")
         Using f As DeclareLive.DeclareLive = Show(Of DeclareLive.DeclareLive)()
             Assert.Equal("beWISE Host Stand-in 1.0 - DeclareLive", f.Text)
@@ -28,7 +28,7 @@ Public Class DeclareLiveTests
     End Sub
 
     <Fact>
-    Public Sub D2_RowFollowsWritesOfItsVariable()
+    Public Sub RowFollowsWritesOfItsVariable()
         UseStore("Temp DOUBLE 21.5", "Count INTEGER 42", "Temperature INTEGER 5")
         Using f As DeclareLive.DeclareLive = Show(Of DeclareLive.DeclareLive)()
             f.cb_V(7).SelectedItem = "Temp"
@@ -45,7 +45,7 @@ Public Class DeclareLiveTests
     End Sub
 
     <Fact>
-    Public Sub D3_SetWritesEveryFilledRow()
+    Public Sub SetWritesEveryFilledRow()
         UseStore("Count INTEGER 42", "Name STRING old", "Temp DOUBLE 21.5", "Temperature INTEGER 5")
         Using f As DeclareLive.DeclareLive = Show(Of DeclareLive.DeclareLive)()
             f.cb_V(1).Text = "Count"
@@ -89,7 +89,7 @@ Public Class DeclareLiveTests
     End Sub
 
     <Fact>
-    Public Sub D4_ManagerLooksUpTheTypedName()
+    Public Sub ManagerLooksUpTheTypedName()
         UseStore("Temp DOUBLE 21.5")
         Variable("Temp").SetProperties("Tank", 100, 2, -5, 80)
         Using f As DeclareLive.DeclareLive = Show(Of DeclareLive.DeclareLive)()
@@ -104,7 +104,7 @@ Public Class DeclareLiveTests
     End Sub
 
     <Fact>
-    Public Sub D5_CreatesEachType()
+    Public Sub CreatesEachType()
         UseStore()
         Using f As DeclareLive.DeclareLive = Show(Of DeclareLive.DeclareLive)()
             For Each created In {({"Level", "INTEGER", "12"}), ({"Speed", "DOUBLE", "2.5"}), ({"Mode", "STRING", "auto"})}
@@ -151,7 +151,7 @@ Public Class DeclareLiveTests
     End Sub
 
     <Fact>
-    Public Sub D6_UpdatesValueAndProperties()
+    Public Sub UpdatesValueAndProperties()
         UseStore("Temp DOUBLE 21.5", "Temperature INTEGER 5")
         Using f As DeclareLive.DeclareLive = Show(Of DeclareLive.DeclareLive)()
             Fill(f, "cbVariable", "Temp", "txSet", "30.5", "txDesc", "Tank", "txRef", "50", "txRes", "3", "txMin", "-1", "txMax", "90")
@@ -167,7 +167,7 @@ Public Class DeclareLiveTests
     End Sub
 
     <Fact>
-    Public Sub D7_DeletesTheVariable()
+    Public Sub DeletesTheVariable()
         UseStore("Temp DOUBLE 21.5", "Count INTEGER 42", "Counter INTEGER 1")
         Using f As DeclareLive.DeclareLive = Show(Of DeclareLive.DeclareLive)()
             Fill(f, "cbVariable", "Temp")
@@ -183,7 +183,7 @@ Public Class DeclareLiveTests
     End Sub
 
     <Fact>
-    Public Sub D8_LinkOpensTheSite()
+    Public Sub LinkOpensTheSite()
         UseStore()
         Using f As DeclareLive.DeclareLive = Show(Of DeclareLive.DeclareLive)()
             Assert.Equal("http://www.landevex.com", Clicked(Part(Of ToolStripStatusLabel)(f, "ToolStripStatusLabel2")))

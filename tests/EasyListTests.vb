@@ -5,7 +5,7 @@ Public Class EasyListTests
     End Function
 
     <Fact>
-    Public Sub L1_StartListsEveryVariable()
+    Public Sub StartListsEveryVariable()
         UseStore("Temp DOUBLE 21.5", "Count INTEGER 42", "State STRING on")
         Using f As EasyList.Form1 = Show(Of EasyList.Form1)()
             Assert.Equal("beWISE Host Stand-in 1.0 - EasyList", f.Text)
@@ -15,7 +15,7 @@ Public Class EasyListTests
     End Sub
 
     <Fact>
-    Public Sub L2_FilterKeepsNamesBeginningWithIt()
+    Public Sub FilterKeepsNamesBeginningWithIt()
         UseStore("Temp DOUBLE 21.5", "Temp2 INTEGER 1", "Tank INTEGER 2")
         Using f As EasyList.Form1 = Show(Of EasyList.Form1)()
             Part(Of TextBox)(f, "tFilter").Text = "Te"
@@ -26,7 +26,7 @@ Public Class EasyListTests
     End Sub
 
     <Fact>
-    Public Sub L3_ValuesAndCountFollowTheHost()
+    Public Sub ValuesAndCountFollowTheHost()
         UseStore("Temp DOUBLE 21.5", "Count INTEGER 42")
         Using f As EasyList.Form1 = Show(Of EasyList.Form1)()
             Variable("Temp").varValue = 22.75
@@ -54,7 +54,7 @@ Public Class EasyListTests
     End Sub
 
     <Fact>
-    Public Sub L4_SliderSetsTheInterval()
+    Public Sub SliderSetsTheInterval()
         UseStore("Temp DOUBLE 21.5")
         Using f As EasyList.Form1 = Show(Of EasyList.Form1)()
             Dim slider As TrackBar = Part(Of TrackBar)(f, "TrackBar1")
@@ -66,7 +66,7 @@ Public Class EasyListTests
     End Sub
 
     <Fact>
-    Public Sub L5_LinkOpensTheSite()
+    Public Sub LinkOpensTheSite()
         UseStore()
         Using f As EasyList.Form1 = Show(Of EasyList.Form1)()
             Assert.Equal("http://www.landevex.example", Clicked(Part(Of ToolStripStatusLabel)(f, "ToolStripStatusLabel2")))

@@ -37,7 +37,7 @@ Public Class EasyLoggerTests
     End Function
 
     <Fact>
-    Public Sub G1_StartListsEveryVariableInTimeMode()
+    Public Sub StartListsEveryVariableInTimeMode()
         UseStore("Temp DOUBLE 21.5", "Count INTEGER 42")
         Using f As EasyLogger.EasyLogger = Show(Of EasyLogger.EasyLogger)()
             Assert.Equal("beWISE Host Stand-in 1.0 - EasyLogger", f.Text)
@@ -52,7 +52,7 @@ Public Class EasyLoggerTests
     End Sub
 
     <Fact>
-    Public Sub G2_SlotsShowAndRefreshTheirVariables()
+    Public Sub SlotsShowAndRefreshTheirVariables()
         UseStore("Temp DOUBLE 21.5", "Count INTEGER 42")
         Using f As EasyLogger.EasyLogger = Show(Of EasyLogger.EasyLogger)()
             f.cb_V(3).Text = "Temp"
@@ -73,7 +73,7 @@ Public Class EasyLoggerTests
     End Sub
 
     <Fact>
-    Public Sub G3_OpenAppendsToTheFileAndCloseClosesIt()
+    Public Sub OpenAppendsToTheFileAndCloseClosesIt()
         UseStore("Temp DOUBLE 21.5")
         Using f As EasyLogger.EasyLogger = Show(Of EasyLogger.EasyLogger)()
             Dim log As String = NewLog()
@@ -93,7 +93,7 @@ Public Class EasyLoggerTests
     End Sub
 
     <Fact>
-    Public Sub G4_TimeBasedLoggingWritesARowEachTick()
+    Public Sub TimeBasedLoggingWritesARowEachTick()
         UseStore("Temp DOUBLE 21.5", "Count INTEGER 42")
         Using f As EasyLogger.EasyLogger = Show(Of EasyLogger.EasyLogger)()
             Dim log As String = NewLog()
@@ -133,7 +133,7 @@ Public Class EasyLoggerTests
     End Sub
 
     <Fact>
-    Public Sub G5_EventBasedLoggingWritesARowForEachWriteOfTheTrigger()
+    Public Sub EventBasedLoggingWritesARowForEachWriteOfTheTrigger()
         UseStore("Temp DOUBLE 21.5", "Count INTEGER 42")
         Using f As EasyLogger.EasyLogger = Show(Of EasyLogger.EasyLogger)()
             Dim log As String = NewLog()
@@ -157,7 +157,7 @@ Public Class EasyLoggerTests
     End Sub
 
     <Fact>
-    Public Sub G6_LinkOpensTheSite()
+    Public Sub LinkOpensTheSite()
         UseStore()
         Using f As EasyLogger.EasyLogger = Show(Of EasyLogger.EasyLogger)()
             Assert.Equal("http://www.landevex.example", Clicked(Part(Of ToolStripStatusLabel)(f, "ToolStripStatusLabel2")))
